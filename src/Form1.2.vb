@@ -30,7 +30,7 @@ Partial Public Class Form1
     Friend WithEvents ComboBox11 As System.Windows.Forms.ComboBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Double buffering cuts flicker from the many overlaid child controls repainting together.
         Me.SetStyle(ControlStyles.UserPaint _
           Or ControlStyles.AllPaintingInWmPaint _

@@ -320,7 +320,7 @@ Partial Public Class Form1
         ' or search path.
         Process.Start("VTFCmd.exe", """" & OpenFileDialog1.FileName & """")
     End Sub
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseClick
         ' Only the right button rebuilds the menu. It is cleared first so repeated clicks don't
         ' stack titles.
         If e.Button = Windows.Forms.MouseButtons.Right Then

@@ -84,11 +84,9 @@ Partial Public Class Form1
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
 
     ''' <summary>
-    ''' Runs as the main window closes, so the companion window does not stay open after it. With no
-    ''' Handles clause, it takes effect only when attached to FormClosing, either in the designer or
-    ''' with AddHandler.
+    ''' Runs as the main window closes, so the companion window does not stay open after it.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Form3 here is the Visual Basic default instance. This closes that shared instance only,
         ' not any other Form3 created with New.
         Form3.Close()
