@@ -211,7 +211,6 @@ Partial Class Form1
         '
         Me.PictureBox12.BackColor = System.Drawing.Color.Transparent
         Me.PictureBox12.BackgroundImage = Global.Light_Board_Genie.My.Resources.Resources.Chamber_progress
-        Me.PictureBox12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.PictureBox12.Location = New System.Drawing.Point(24, 642)
         Me.PictureBox12.Name = "PictureBox12"
         Me.PictureBox12.Size = New System.Drawing.Size(20, 12)
@@ -438,7 +437,6 @@ Partial Class Form1
         '
         Me.CheckBox12.Appearance = System.Windows.Forms.Appearance.Button
         Me.CheckBox12.BackgroundImage = Global.Light_Board_Genie.My.Resources.Resources.sound
-        Me.CheckBox12.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.CheckBox12.Location = New System.Drawing.Point(1092, 154)
         Me.CheckBox12.Name = "CheckBox12"
         Me.CheckBox12.Size = New System.Drawing.Size(40, 40)
@@ -898,7 +896,6 @@ Partial Class Form1
         '
         'PictureBox13
         '
-        Me.PictureBox13.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.PictureBox13.Location = New System.Drawing.Point(176, 30)
         Me.PictureBox13.Name = "PictureBox13"
         Me.PictureBox13.Size = New System.Drawing.Size(24, 24)
@@ -1260,8 +1257,7 @@ Partial Class Form1
         '
         'Form1
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1148, 1048)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.Label6)
