@@ -2,10 +2,6 @@ Imports Res = Light_Board_Genie.My.Resources.Resources
 
 ' The board editor: chamber number, slots, dirt, flicker, mute, board text, unlock, slot 1 menu.
 Public Class BoardTests
-    Private Shared Sub Rebuilt(board As Form1)
-        Assert.True(Pump(Function() Not board.Timer1.Enabled))
-    End Sub
-
     <Fact>
     Public Sub ChamberNumberShowsStepTotalBigNumberAndBar()
         Ui.Run(Sub()

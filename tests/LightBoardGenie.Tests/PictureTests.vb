@@ -11,7 +11,7 @@ Public Class PictureTests
                    Using board = OpenBoard()
                        board.ComboBox1.SelectedIndex = 2
                        board.CheckBox1.Checked = True
-                       Assert.True(Pump(Function() Not board.Timer1.Enabled))
+                       Rebuilt(board)
                        Assert.True(board.Timer5.Enabled)
                        Assert.True(Pump(Function() Not board.Timer5.Enabled))
                        board.SaveFileDialog2.FileName = path

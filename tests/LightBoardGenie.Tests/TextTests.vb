@@ -60,7 +60,7 @@ Public Class TextTests
         Ui.Run(Sub()
                    Using board = MakeBoard()
                        board.CheckBox11.Checked = False
-                       Assert.True(Pump(Function() Not board.Timer1.Enabled))
+                       Rebuilt(board)
                        Assert.DoesNotContain("""dirt""", board.TextBox3.Text)
                        Assert.Contains("""light_flicker_02""" & vbCrLf & vbCrLf & vbTab & vbTab & vbTab & """icons""", board.TextBox3.Text)
                    End Using
@@ -72,7 +72,7 @@ Public Class TextTests
         Ui.Run(Sub()
                    Using board = MakeBoard()
                        board.ComboBox2.SelectedIndex = 0
-                       Assert.True(Pump(Function() Not board.Timer1.Enabled))
+                       Rebuilt(board)
                        Dim lines = board.TextBox3.Text.Split({vbCrLf}, StringSplitOptions.None)
                        Dim first = Array.IndexOf(lines, T4 & """cube_button"" ""1""")
                        Assert.Equal(Enumerable.Repeat(T4, 9), lines.Skip(first + 1).Take(9))

@@ -60,9 +60,14 @@ Friend Module Ui
     Public Function OpenBoard() As Form1
         Dim board As New Form1()
         board.Show()
-        Pump(Function() Not board.Timer1.Enabled)
+        Rebuilt(board)
         Return board
     End Function
+
+    ' Waits for the one rebuild (Timer1_Tick) that a change starts.
+    Public Sub Rebuilt(board As Form1)
+        Assert.True(Pump(Function() Not board.Timer1.Enabled))
+    End Sub
 
     Public Function Pixel(image As Image) As Color
         Return DirectCast(image, Bitmap).GetPixel(0, 0)
