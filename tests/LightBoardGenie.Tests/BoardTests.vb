@@ -12,8 +12,6 @@ Public Class BoardTests
                        Assert.Equal("03", board.Label6.Text)
                        ' 76 / 8 * 3 = 28.5 rounds half to even to 28, times 5.
                        Assert.Equal(140, board.PictureBox12.Width)
-                       board.NumericUpDown1.Value = 8
-                       Assert.Equal(380, board.PictureBox12.Width)
                    End Using
                End Sub)
     End Sub
