@@ -238,14 +238,13 @@ Partial Public Class Form1
                 ' Replace clears every copy of the marker at once, not only the one found at
                 ' start.
                 TextBox3.Text = TextBox3.Text.Replace(detectmove, Nothing)
-                ' SendKeys goes to whichever control has focus, so TextBox3 must hold focus with
-                ' the caret at start before the key is sent.
+                ' TextBox3 takes focus with the caret at start, where the marker used to begin.
                 TextBox3.Focus()
                 TextBox3.DeselectAll()
                 TextBox3.SelectionStart = start
-                ' Delete removes the character after the caret, where the marker used to begin,
-                ' which takes away the break left by the emptied line.
-                SendKeys.Send("{DELETE}")
+                ' Selecting the break after the caret and replacing it with nothing removes the
+                ' break left by the emptied line, as the Delete key does.
+                TextBox3.SelectionLength = vbNewLine.Length : TextBox3.SelectedText = ""
             End If
         Next
     End Sub

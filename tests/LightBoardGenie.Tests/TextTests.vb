@@ -138,10 +138,8 @@ Public Class TextTests
                        board.TextBox3.Text = board.TextBox3.Text.Replace(slotLine, """laser_field"" ""1""" & vbCrLf & T4 & "%" & vbCrLf)
                        board.Button6.PerformClick()
                        Pump(Function() False, 0.5)
-                       ' The marker goes and the text around it stays (the line break after it is left to
-                       ' the Delete key that Button6 sends).
-                       Assert.DoesNotContain("%", board.TextBox3.Text)
-                       Assert.Equal(unmarked.Replace(vbCrLf, ""), board.TextBox3.Text.Replace(vbCrLf, ""))
+                       ' The marker line goes and the lines around it close up.
+                       Assert.Equal(unmarked, board.TextBox3.Text)
                    End Using
                End Sub)
     End Sub
