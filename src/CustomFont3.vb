@@ -21,11 +21,11 @@ Module CustomFont3
         Try
             _pfc = New PrivateFontCollection()
             ' AddMemoryFont takes a pointer and a length, so the resource bytes are first copied
-            ' into unmanaged memory.
+            ' into unmanaged memory. The collection reads the font from there while it is used,
+            ' so that memory is kept for the rest of the program.
             _fontMemoryPointer = Marshal.AllocCoTaskMem(My.Resources.UniversLTStd_BoldCn.Length)
             Marshal.Copy(My.Resources.UniversLTStd_BoldCn, 0, _fontMemoryPointer, My.Resources.UniversLTStd_BoldCn.Length)
             _pfc.AddMemoryFont(_fontMemoryPointer, My.Resources.UniversLTStd_BoldCn.Length)
-            Marshal.FreeCoTaskMem(_fontMemoryPointer)
 
         Catch ex As Exception
 

@@ -235,9 +235,9 @@ Partial Public Class Form1
             Dim detectmove As String = line
             If detectmove = Chr(9) + Chr(9) + Chr(9) + Chr(9) + "%" Then
                 Dim start As Integer = TextBox3.Text.IndexOf(detectmove)
-                ' Replace clears every copy of the marker at once, not only the one found at
-                ' start.
-                TextBox3.Text = TextBox3.Text.Replace(detectmove, Nothing)
+                ' Remove takes out only the marker found at start, so a later marker line is still
+                ' there for its own pass.
+                TextBox3.Text = TextBox3.Text.Remove(start, detectmove.Length)
                 ' TextBox3 takes focus with the caret at start, where the marker used to begin.
                 TextBox3.Focus()
                 TextBox3.DeselectAll()
@@ -290,6 +290,7 @@ Partial Public Class Form1
         ' CopyFromScreen takes the pixels now on screen at the picture box's client origin. Any
         ' window covering it ends up in the image.
         gr.CopyFromScreen(PictureBox1.PointToScreen(New Point(0, 0)).X, PictureBox1.PointToScreen(New Point(0, 0)).Y, 0, 0, PictureBox1.Size)
+        gr.Dispose()
         ' The capture is kept in PictureBox15 so the save handler can write it once a file name is
         ' chosen.
         PictureBox15.Image = printScreen
@@ -304,6 +305,7 @@ Partial Public Class Form1
         Dim printScreen As New Drawing.Bitmap(PictureBox1.Size.Width, PictureBox1.Size.Height)
         Dim gr As Graphics = Graphics.FromImage(printScreen)
         gr.CopyFromScreen(PictureBox1.PointToScreen(New Point(0, 0)).X, PictureBox1.PointToScreen(New Point(0, 0)).Y, 0, 0, PictureBox1.Size)
+        gr.Dispose()
         PictureBox15.Image = printScreen
         Timer5.Stop()
     End Sub
@@ -348,11 +350,11 @@ Module CustomFont
         Try
             _pfc = New System.Drawing.Text.PrivateFontCollection
             ' AddMemoryFont takes a pointer, so the resource bytes are copied into unmanaged
-            ' memory first.
+            ' memory first. The collection reads the font from that memory for as long as it is
+            ' used, so the memory is kept for the rest of the program.
             Dim ptrbuffer As IntPtr = System.Runtime.InteropServices.Marshal.AllocCoTaskMem(My.Resources.UniversLTStd_BoldCn.Length)
             System.Runtime.InteropServices.Marshal.Copy(My.Resources.UniversLTStd_BoldCn, 0, ptrbuffer, My.Resources.UniversLTStd_BoldCn.Length)
             _pfc.AddMemoryFont(ptrbuffer, My.Resources.UniversLTStd_BoldCn.Length)
-            System.Runtime.InteropServices.Marshal.FreeCoTaskMem(ptrbuffer)
         Catch ex As Exception
         End Try
     End Sub
@@ -373,7 +375,6 @@ Module CustomFont2
             Dim ptrbuffer As IntPtr = System.Runtime.InteropServices.Marshal.AllocCoTaskMem(My.Resources.UniversLTStd_LightUltraCn.Length)
             System.Runtime.InteropServices.Marshal.Copy(My.Resources.UniversLTStd_LightUltraCn, 0, ptrbuffer, My.Resources.UniversLTStd_LightUltraCn.Length)
             _pfc.AddMemoryFont(ptrbuffer, My.Resources.UniversLTStd_LightUltraCn.Length)
-            System.Runtime.InteropServices.Marshal.FreeCoTaskMem(ptrbuffer)
         Catch ex As Exception
             MsgBox("ERROR OCCURRED. Cannot Load Fonts.")
         End Try

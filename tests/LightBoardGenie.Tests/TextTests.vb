@@ -140,6 +140,12 @@ Public Class TextTests
                        Pump(Function() False, 0.5)
                        ' The marker line goes and the lines around it close up.
                        Assert.Equal(unmarked, board.TextBox3.Text)
+                       ' Two marker lines go in one click, each with its own line.
+                       Dim lit = """laser_field"" ""1""" & vbCrLf
+                       board.TextBox3.Text = unmarked.Replace(lit & T4 & vbCrLf & T4 & vbCrLf, lit & T4 & "%" & vbCrLf & T4 & "%" & vbCrLf)
+                       board.Button6.PerformClick()
+                       Pump(Function() False, 0.5)
+                       Assert.Equal(unmarked.Replace(lit & T4 & vbCrLf & T4 & vbCrLf, lit), board.TextBox3.Text)
                    End Using
                End Sub)
     End Sub
