@@ -133,15 +133,15 @@ Public Class TextTests
     Public Sub MarkerLineIsRemoved()
         Ui.Run(Sub()
                    Using board = MakeBoard()
-                       Dim slotLine = """laser_field"" ""1""" & vbCrLf & T4 & vbCrLf
-                       Dim unmarked = board.TextBox3.Text.Replace(slotLine, """laser_field"" ""1""" & vbCrLf)
-                       board.TextBox3.Text = board.TextBox3.Text.Replace(slotLine, """laser_field"" ""1""" & vbCrLf & T4 & "%" & vbCrLf)
+                       Dim lit = """laser_field"" ""1""" & vbCrLf
+                       Dim slotLine = lit & T4 & vbCrLf
+                       Dim unmarked = board.TextBox3.Text.Replace(slotLine, lit)
+                       board.TextBox3.Text = board.TextBox3.Text.Replace(slotLine, lit & T4 & "%" & vbCrLf)
                        board.Button6.PerformClick()
                        Pump(Function() False, 0.5)
                        ' The marker line goes and the lines around it close up.
                        Assert.Equal(unmarked, board.TextBox3.Text)
                        ' Two marker lines go in one click, each with its own line.
-                       Dim lit = """laser_field"" ""1""" & vbCrLf
                        board.TextBox3.Text = unmarked.Replace(lit & T4 & vbCrLf & T4 & vbCrLf, lit & T4 & "%" & vbCrLf & T4 & "%" & vbCrLf)
                        board.Button6.PerformClick()
                        Pump(Function() False, 0.5)
