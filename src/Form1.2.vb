@@ -119,18 +119,18 @@ Partial Public Class Form1
         End If
 
         'Create Vars
-        Dim StuffX As Integer
+        Dim barUnits As Integer
         Dim stepValue As Integer
-        Dim multiply As Integer
+        Dim totalSteps As Integer
 
         'Animate
         Try
             stepValue = Convert.ToInt32(NumericUpDown1.Value)
-            multiply = Convert.ToInt32(NumericUpDown2.Value)
+            totalSteps = Convert.ToInt32(NumericUpDown2.Value)
             ' "/" divides as Double and CType rounds half to even: step 3 of 8 gives 76/8*3 =
             ' 28.5, rounded to 28, so width 140. A full bar (step = total) is 76*5 = 380 pixels.
-            StuffX = CType((76 / multiply * stepValue), Integer)
-            PictureBox12.Width = StuffX * 5
+            barUnits = CType((76 / totalSteps * stepValue), Integer)
+            PictureBox12.Width = barUnits * 5
         Catch ex As Exception
         End Try
 
@@ -170,16 +170,16 @@ Partial Public Class Form1
         Label5.Text = levelnumA.Text & "/" & levelnumB.Text
 
         'Update progress pic
-        Dim StuffX As Integer
+        Dim barUnits As Integer
         Dim stepValue As Integer
-        Dim multiply As Integer
+        Dim totalSteps As Integer
 
         'Animate
         Try
             stepValue = Convert.ToInt32(NumericUpDown1.Value)
-            multiply = Convert.ToInt32(NumericUpDown2.Value)
-            StuffX = CType((76 / multiply * stepValue), Integer)
-            PictureBox12.Width = StuffX * 5
+            totalSteps = Convert.ToInt32(NumericUpDown2.Value)
+            barUnits = CType((76 / totalSteps * stepValue), Integer)
+            PictureBox12.Width = barUnits * 5
         Catch ex As Exception
         End Try
 
