@@ -232,12 +232,11 @@ Partial Public Class Form1
         ' does not change what the loop walks over. A marker line is exactly four tabs then "%",
         ' with nothing after it.
         For Each line As String In TextBox3.Lines ' (!!) instantly deletes the next line (ONLY AFTER DECLARING THE CUSTOM SETTINGS/INCLUDES/ETC.
-            Dim detectmove As String = line
-            If detectmove = Chr(9) + Chr(9) + Chr(9) + Chr(9) + "%" Then
-                Dim start As Integer = TextBox3.Text.IndexOf(detectmove)
+            If line = vbTab & vbTab & vbTab & vbTab & "%" Then
+                Dim start As Integer = TextBox3.Text.IndexOf(line)
                 ' Remove takes out only the marker found at start, so a later marker line is still
                 ' there for its own pass.
-                TextBox3.Text = TextBox3.Text.Remove(start, detectmove.Length)
+                TextBox3.Text = TextBox3.Text.Remove(start, line.Length)
                 ' TextBox3 takes focus with the caret at start, where the marker used to begin.
                 TextBox3.Focus()
                 TextBox3.DeselectAll()
@@ -325,7 +324,6 @@ Partial Public Class Form1
         ' Only the right button rebuilds the menu. It is cleared first so repeated clicks don't
         ' stack titles.
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            Dim title As PictureBox = CType(sender, PictureBox)
             ContextMenuStrip1.Items.Clear()
             ContextMenuStrip1.Items.Insert(0, New ToolStripLabel("Slot 1"))
             ContextMenuStrip1.Items(0).Name = "label1"
